@@ -253,6 +253,50 @@ Partial Public Class Form2
         Update3D()
     End Sub
 
+    ''' <summary>
+    ''' Draw the layout preview of the 3D tab on Panel3 from the stored settings
+    ''' </summary>
+    Public Sub Update3D()
+        ' Before the panel has a window there is nothing to draw on; its first Paint draws.
+        If Not Panel3.IsHandleCreated Then Exit Sub
+        ' Each frame is one unit high and as wide as the primary screen is for its height.
+        Dim halfWidth As Double = Screen.PrimaryScreen.Bounds.Width / Screen.PrimaryScreen.Bounds.Height / 2
+        Dim g As Graphics = Panel3.CreateGraphics()
+        g.Clear(Panel3.BackColor)
+        For i As Integer = 0 To My.Settings.Windows
+            Dim x As Double = My.Settings.PosX + My.Settings.ShiftX * i + My.Settings.ShiftXQ * i * i
+            Dim y As Double = My.Settings.PosY + My.Settings.ShiftY * i + My.Settings.ShiftYQ * i * i
+            Dim z As Double = My.Settings.PosZ - My.Settings.Interval * i
+            Dim corners() As PointF = New PointF(3) {}
+            Dim visible() As Boolean = New Boolean(3) {}
+            For k As Integer = 0 To 3
+                visible(k) = Project3D(x + If(k = 0 Or k = 3, -halfWidth, halfWidth), y + If(k < 2, 0.5, -0.5), z, corners(k))
+            Next
+            For k As Integer = 0 To 3
+                If visible(k) And visible((k + 1) Mod 4) Then g.DrawLine(SystemPens.WindowText, corners(k), corners((k + 1) Mod 4))
+            Next
+        Next
+        g.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Project a point of the layout onto Panel3; False when it lies behind the camera
+    ''' </summary>
+    Private Function Project3D(ByVal x As Double, ByVal y As Double, ByVal z As Double, ByRef pt As PointF) As Boolean
+        ' The camera looks at the origin from Dist away, turned CamY about Y and tilted CamX about X.
+        Dim turn As Double = My.Settings.CamY * Math.PI / 180
+        Dim tilt As Double = My.Settings.CamX * Math.PI / 180
+        Dim tx As Double = x * Math.Cos(turn) + z * Math.Sin(turn)
+        Dim tz As Double = z * Math.Cos(turn) - x * Math.Sin(turn)
+        Dim ty As Double = y * Math.Cos(tilt) - tz * Math.Sin(tilt)
+        Dim depth As Double = My.Settings.Dist - (y * Math.Sin(tilt) + tz * Math.Cos(tilt))
+        If depth < 0.01 Then Return False
+        ' Pov is the vertical field of view, spread over the panel's height.
+        Dim focal As Double = Panel3.ClientSize.Height / 2 / Math.Tan(My.Settings.Pov * Math.PI / 360)
+        pt = New PointF(Panel3.ClientSize.Width / 2 + focal * tx / depth, Panel3.ClientSize.Height / 2 - focal * ty / depth)
+        Return True
+    End Function
+
     Private Sub scrollBackOpacity_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles scrollBackOpacity.ValueChanged
         SaveSettings()
     End Sub
@@ -380,7 +424,7 @@ Partial Public Class Form2
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim msgs As String = My.Resources.EnhFlip3D
-        If Globalization.CultureInfo.CurrentUICulture.Name.StartsWith("en") Then msgs = "Minimize all windows without this and click [OK} to make the background image."
+        If Globalization.CultureInfo.CurrentUICulture.Name.StartsWith("en") Then msgs = "Minimize all windows without this and click [OK] to make the background image."
         If MsgBox(msgs, MsgBoxStyle.OkCancel Or MsgBoxStyle.Information) = MsgBoxResult.Ok Then
             ' The dialog is hidden so it does not appear in the capture. The one-second pause
             ' gives the screen time to redraw without it.
