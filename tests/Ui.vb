@@ -31,6 +31,7 @@ Friend Module Ui
         If watch Is Nothing Then
             watch = New Timer With {.Interval = 100}
             watch.Start()
+            Application.AddMessageFilter(New KeyFilter())
         End If
         Dim form As New Thlips4D.Form2()
         form.Show()
@@ -74,10 +75,11 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Types into a control as from the keyboard, then presses Return
+    ''' Types into a control as from the keyboard, over what it held, then presses Return
     ''' </summary>
     Sub TypeInto(ByVal c As Control, ByVal text As String)
         Click(c)
+        Xdo("key End" & String.Concat(Enumerable.Repeat(" BackSpace", c.Text.Length)))
         Xdo("type --delay 20 """ & text & """")
         Xdo("key Return")
     End Sub
@@ -110,13 +112,15 @@ Friend Module Ui
         Return answers.Count = 0
     End Function
 
+    ''' <summary>
+    ''' Every control inside root, at any depth
+    ''' </summary>
+    Function Inside(ByVal root As Control) As IEnumerable(Of Control)
+        Return root.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Inside(c)))
+    End Function
+
     Function Find(Of T As Control)(ByVal root As Control, ByVal match As Func(Of T, Boolean)) As T
-        For Each c As Control In root.Controls
-            If TypeOf c Is T AndAlso match(CType(c, T)) Then Return CType(c, T)
-            Dim inner As T = Find(Of T)(c, match)
-            If inner IsNot Nothing Then Return inner
-        Next
-        Return Nothing
+        Return Inside(root).OfType(Of T).FirstOrDefault(match)
     End Function
 
     ''' <summary>
@@ -164,6 +168,20 @@ Friend Module Ui
 End Module
 
 ''' <summary>
+''' DoEvents, unlike the program's message loop, hands keys to no form: this hands Escape and Enter
+''' to the form's buttons as the loop does
+''' </summary>
+Friend Class KeyFilter
+    Implements IMessageFilter
+
+    Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+        Const WM_KEYDOWN As Integer = &H100
+        Dim target As Control = Control.FromChildHandle(m.HWnd)
+        Return m.Msg = WM_KEYDOWN AndAlso target IsNot Nothing AndAlso target.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed
+    End Function
+End Class
+
+''' <summary>
 ''' Each test starts from the default settings, and its windows are closed after it
 ''' </summary>
 Public MustInherit Class FormTests
@@ -174,6 +192,8 @@ Public MustInherit Class FormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' A test that failed amid a drag leaves no button down for the next.
+        Xdo("mouseup 1")
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
