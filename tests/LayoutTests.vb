@@ -44,26 +44,28 @@ Public Class LayoutTests
         Click(Find(Of Button)(dialog, Function(b) b.Text = "OK"))
     End Sub
 
+    ''' <summary>
+    ''' Picks red with the colour button: the button shows it and it is stored
+    ''' </summary>
+    Private Sub AssertPicksRed(ByVal button As Button, ByVal stored As Func(Of Color))
+        WhenDialogs(AddressOf PickRed)
+        Click(button)
+        Assert.Equal(Color.Red.ToArgb(), button.BackColor.ToArgb())
+        Ui.Stored.Reload()
+        Assert.Equal(Color.Red.ToArgb(), stored().ToArgb())
+    End Sub
+
     <Fact>
     Public Sub ColorKeyButtonStoresThePickedColour()
-        Dim form As Thlips4D.Form2 = OpenForm2()
-        WhenDialogs(AddressOf PickRed)
-        Click(form.buttonColorKey)
-        Assert.Equal(Color.Red.ToArgb(), form.buttonColorKey.BackColor.ToArgb())
-        Stored.Reload()
-        Assert.Equal(Color.Red.ToArgb(), Stored.ColorKey.ToArgb())
+        AssertPicksRed(OpenForm2().buttonColorKey, Function() Ui.Stored.ColorKey)
     End Sub
 
     <Fact>
     Public Sub BackgroundColourButtonStoresThePickedColour()
-        Stored.Background = 1
+        Ui.Stored.Background = 1
         Dim form As Thlips4D.Form2 = OpenForm2()
         form.TabControl3.SelectedTab = form.TabPage4
-        WhenDialogs(AddressOf PickRed)
-        Click(form.buttonBgColor)
-        Assert.Equal(Color.Red.ToArgb(), form.buttonBgColor.BackColor.ToArgb())
-        Stored.Reload()
-        Assert.Equal(Color.Red.ToArgb(), Stored.BgColor.ToArgb())
+        AssertPicksRed(form.buttonBgColor, Function() Ui.Stored.BgColor)
     End Sub
 
     <Fact>
