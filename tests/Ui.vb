@@ -11,6 +11,7 @@ Friend Module Ui
     Private ReadOnly answers As New Queue(Of Action(Of Form))
     Private ReadOnly answered As New HashSet(Of Form)
     Private WithEvents watch As Timer
+    Private ReadOnly keys As New KeyFilter()
     ''' <summary>
     ''' The dialogs that opened with no answer queued, closed unanswered
     ''' </summary>
@@ -28,11 +29,12 @@ Friend Module Ui
     Function OpenForm2(Optional ByVal culture As String = "en-US") As Thlips4D.Form2
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(culture)
         Unexpected.Clear()
-        If watch Is Nothing Then
-            watch = New Timer With {.Interval = 100}
-            watch.Start()
-            Application.AddMessageFilter(New KeyFilter())
-        End If
+        ' Timers and filters belong to the thread that sets them, and a test may run on another.
+        If watch IsNot Nothing Then watch.Dispose()
+        watch = New Timer With {.Interval = 100}
+        watch.Start()
+        Application.RemoveMessageFilter(keys)
+        Application.AddMessageFilter(keys)
         Dim form As New Thlips4D.Form2()
         form.Show()
         Pump()
