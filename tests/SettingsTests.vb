@@ -71,16 +71,12 @@ Public Class SettingsTests
                                                  form.Panel1, form.Label12, form.trackTrailPercent, form.TableLayoutPanel7}
                                                  Select If(c.Enabled, 1, 0))
         Assert.Equal("0 0 1 0 0 0 0", state())
-        form.checkStack.Checked = True
-        form.checkUpdate.Checked = True
-        form.checkTrail.Checked = True
-        form.checkThumbnail.Checked = True
-        Assert.Equal("1 1 0 1 1 1 1", state())
-        form.checkStack.Checked = False
-        form.checkUpdate.Checked = False
-        form.checkTrail.Checked = False
-        form.checkThumbnail.Checked = False
-        Assert.Equal("0 0 1 0 0 0 0", state())
+        For Each checked As Boolean In {True, False}
+            For Each box As CheckBox In {form.checkStack, form.checkUpdate, form.checkTrail, form.checkThumbnail}
+                box.Checked = checked
+            Next
+            Assert.Equal(If(checked, "1 1 0 1 1 1 1", "0 0 1 0 0 0 0"), state())
+        Next
         Assert.Equal(0, Stored.UpdateInterval)
         Assert.Equal(CInt(DockStyle.None), Stored.ThumbnailPos)
 
