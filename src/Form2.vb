@@ -459,6 +459,7 @@ Partial Public Class Form2
                     MsgBox("次のエラーにより保存されませんでした:" + vbCrLf + ex.Message, MsgBoxStyle.Critical)
                 End Try
             End If
+            screenImg.Dispose()
         End If
     End Sub
 
