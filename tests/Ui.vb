@@ -190,6 +190,8 @@ Public MustInherit Class FormTests
     Implements IDisposable
 
     Public Sub New()
+        ' Mono's Reset puts the defaults back only into values already read, and a new test host has read none.
+        Dim read As Boolean = Stored.Stack
         Stored.Reset()
     End Sub
 
