@@ -51,7 +51,7 @@ Partial Public Class Form2
         checkTopDesk.Checked = My.Settings.TopDesk
 
         ' DockStyle.None doubles as "thumbnails off".
-        checkThumbnail.Checked = If(My.Settings.ThumbnailPos = DockStyle.None, False, True)
+        checkThumbnail.Checked = My.Settings.ThumbnailPos <> DockStyle.None
         ' The combo items must be exact DockStyle names. Load selects by ToString and Save parses
         ' the text back, so the two must agree.
         comboThumbnailPos.SelectedItem = IIf(My.Settings.ThumbnailPos <> DockStyle.None, CType(My.Settings.ThumbnailPos, DockStyle).ToString, "Bottom")
@@ -430,9 +430,8 @@ Partial Public Class Form2
             ' gives the screen time to redraw without it.
             Me.Visible = False
             System.Threading.Thread.Sleep(1000)
-            Dim primaryScreenSize As Rectangle = Screen.PrimaryScreen.Bounds
             ' Only the primary screen is captured, starting at its top-left corner.
-            Dim screenImg As New Bitmap(primaryScreenSize.Width, Screen.PrimaryScreen.Bounds.Height, System.Drawing.Imaging.PixelFormat.Format32bppRgb)
+            Dim screenImg As New Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height, System.Drawing.Imaging.PixelFormat.Format32bppRgb)
             Dim g As Graphics = Graphics.FromImage(screenImg)
             g.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Size(screenImg.Width, screenImg.Height))
             g.Dispose()
@@ -475,7 +474,7 @@ Partial Public Class Form2
         SaveSettings()
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles comboModifier.SelectedIndexChanged
+    Private Sub comboModifier_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles comboModifier.SelectedIndexChanged
         SaveSettings()
     End Sub
 End Class
